@@ -118,4 +118,61 @@ Partial Module Module1
                 End Select
         End Select
     End Sub
+
+    ''' <summary>
+    ''' The sibling of lettura_meteo_domani for the day after tomorrow: ico_meteo3 in PictureBox12.
+    ''' </summary>
+    Public Sub lettura_meteo_dopodomani()
+        If Form1.Timer12.Enabled = True Or Form1.Timer16.Enabled = True Then Exit Sub
+        If icMet_sc = 1 Then
+            lettura_meteo_dopodomani_ico2()
+            Exit Sub
+        End If
+        Select Case tred
+            Case 0 : treds = 0
+            Case 1 : treds = 25
+        End Select
+        Call tip_meteo3()
+        Dim indice As Integer = indice_icona(ico_meteo3)
+        ' An unknown code leaves PictureBox12 showing its previous image.
+        If indice = 0 Then Exit Sub
+        Select Case light_o
+            Case 0 : Form1.PictureBox12.Image = Form1.ImageList3.Images(indice + treds)
+            Case 1 : Form1.PictureBox12.Image = Form1.ImageList13.Images(indice + treds)
+        End Select
+    End Sub
+
+    ' The base index, 1 to 25, of an icon code in the table the icon routines share, or 0 for an
+    ' unknown code.
+    Private Function indice_icona(ByVal codice As String) As Integer
+        Select Case codice
+            Case "w1" : Return 1
+            Case "w2" : Return 2
+            Case "w3" : Return 3
+            Case "w4" : Return 4
+            Case "w5" : Return 5
+            Case "w6" : Return 6
+            Case "w7" : Return 7
+            Case "w8", "w108" : Return 8
+            Case "w9", "w109" : Return 9
+            Case "w10", "w110" : Return 10
+            Case "w11", "w111" : Return 11
+            Case "w12", "w112", "w106" : Return 12
+            Case "w13", "w113" : Return 13
+            Case "w14", "w114" : Return 14
+            Case "w15" : Return 15
+            Case "w16" : Return 16
+            Case "w17", "w117" : Return 17
+            Case "w18", "w118" : Return 18
+            Case "w101", "w102" : Return 19
+            Case "w103" : Return 20
+            Case "w104" : Return 21
+            Case "w105" : Return 22
+            Case "w107" : Return 23
+            Case "w115" : Return 24
+            Case "w116" : Return 25
+        End Select
+        Return 0
+    End Function
+
 End Module

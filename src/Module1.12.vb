@@ -1,5 +1,43 @@
 Partial Module Module1
 
+    ' Blocks cut from the downloaded pages: 1 current conditions, 2 sun and moon, 3 update times,
+    ' 4 to 6 the three forecast days, 8 to 10 their wind and pressure.
+    Public dati(15) As String
+    ' Page markers, set by mapas.
+    Public dttmt(12) As String
+    Public a1 As Integer
+    Public a2 As Integer
+    Public a3 As Integer
+    Public ddati As Integer
+    Public tot_giorni As Integer
+    Public att_mod As Integer
+    Public att_met_mod As Integer
+    Public in_aggi As Integer
+    Public web_on As Integer
+    Public nofileweb As Integer
+    Public sifileweb As Integer
+    ' Nonzero until the first refresh, which therefore does not beep.
+    Public primavv As Integer = 1
+    Public stringa As String
+    Public citta_scelta As String
+    ' Page addresses: each page is the first part, the city, then the second part.
+    Public meta As String
+    Public meta1 As String
+    Public metb As String
+    Public metb1 As String
+    Public metc As String
+    Public metc1 As String
+    Public metd As String
+    Public metd1 As String
+    Public mete As String
+    Public mete1 As String
+    Public metgsm As String
+    Public metgsm1 As String
+    Public fmod2 As String
+    Public fmod3 As String
+    Public fmod4 As String
+    Public fmod5 As String
+
     Public Sub aggiorna_meteo()
         ' The GSM option has its own refresh, and nothing below runs for it.
         If Form5.RadioButton2.Checked = True Then
@@ -569,6 +607,287 @@ fine_caso1:
 
         visualizza_dati()
 
+    End Sub
+
+    ''' <summary>
+    ''' Sets the weather site's page addresses from the setting sito_meteo in App.config, and the
+    ''' markers of the pages' format that aggiorna_meteo and the readers cut the pages with.
+    ''' </summary>
+    Sub mapas()
+        Dim sito As String = System.Configuration.ConfigurationManager.AppSettings("sito_meteo")
+        If sito = "" Then sito = "http://127.0.0.1:8765/"
+        meta = sito & "attuale/"
+        meta1 = ".html"
+        metb = sito & "astro/"
+        metb1 = ".html"
+        metc = sito & "aggiornamento/"
+        metc1 = ".html"
+        metd = sito & "giorni/"
+        metd1 = ".html"
+        mete = sito & "vento/"
+        mete1 = ".html"
+        metgsm = sito & "gsm/"
+        metgsm1 = ".html"
+        fmod2 = sito & "orario/"
+        dttmt(1) = "<div class=""attuale"">"
+        dttmt(2) = "</div>"
+        dttmt(3) = "<div class=""astro"">"
+        dttmt(4) = "</div>"
+        dttmt(5) = "<div class=""aggiornamento"">"
+        dttmt(6) = "</div>"
+        ' The altitude field of the update block.
+        dttmt(7) = "class=""alt"">"
+        ' A forecast day: its date (10 characters, dd/mm/yyyy) just before this 10-character
+        ' marker, its fields, then the end of the day.
+        dttmt(8) = "<!--gio-->"
+        dttmt(9) = "</li>"
+        ' The wind page, and each of its days; the day's end marker is 10 characters long.
+        dttmt(10) = "<div class=""vento"">"
+        dttmt(11) = "<section>"
+        dttmt(12) = "</section>"
+        ' The hourly page: each hour starts with fmod4 (10 characters) and its two digits, and
+        ' ends with fmod3. A current page holding fmod5 sends the refresh to the hourly page.
+        fmod3 = "</tr>"
+        fmod4 = "data-ora="""
+        fmod5 = "<a class=""orario"""
+    End Sub
+
+    ''' <summary>
+    ''' The text of the page at url, or Nothing when it cannot be had.
+    ''' </summary>
+    Function DownloadHTMLPage(ByVal url As String) As String
+        On Error GoTo nessuna_pagina
+        Dim client As New System.Net.WebClient
+        client.Encoding = System.Text.Encoding.UTF8
+        DownloadHTMLPage = client.DownloadString(url)
+        client.Dispose()
+        Exit Function
+nessuna_pagina:
+        DownloadHTMLPage = Nothing
+    End Function
+
+    ''' <summary>
+    ''' Starts the refresh log in RichTextBox1 for the method in att_met_mod.
+    ''' </summary>
+    Sub change_metod()
+        Form1.RichTextBox1.Text = " Metodo " & att_met_mod & vbCrLf
+    End Sub
+
+    ''' <summary>
+    ''' Ends the dimming of the window for the refresh.
+    ''' </summary>
+    Sub disattiva_offus()
+        Form1.Opacity = 1
+    End Sub
+
+    ''' <summary>
+    ''' Empties ListBox1 and gives it rows 0 to 47, so that any of them can be replaced.
+    ''' </summary>
+    Sub prepara_listbox()
+        Form1.ListBox1.Items.Clear()
+        For i As Integer = 0 To 47
+            Form1.ListBox1.Items.Add("")
+        Next
+    End Sub
+
+    ' The value of a field of a block, written as class="campo">value<, or N/A when the block has
+    ' no such field.
+    Private Function estrai(ByVal blocco As String, ByVal campo As String) As String
+        Dim segno As String = "class=""" & campo & """>"
+        Dim inizio As Integer = InStr(blocco, segno)
+        If inizio = 0 Then Return "N/A"
+        inizio = inizio + Len(segno)
+        Return Trim(Mid(blocco, inizio, InStr(inizio, blocco & "<", "<") - inizio))
+    End Function
+
+    ' Replaces row riga of ListBox1 with "value * description". An empty block, one that was not
+    ' downloaded or not found, leaves the row as it is.
+    Private Sub scrivi_riga(ByVal riga As Integer, ByVal blocco As String, ByVal campo As String, ByVal descrizione As String)
+        If blocco = "" Then Exit Sub
+        Form1.ListBox1.Items.Item(riga) = estrai(blocco, campo) & " * " & descrizione
+    End Sub
+
+    ' The value of row riga of ListBox1: the text before its first space.
+    Private Function valore(ByVal riga As Integer) As String
+        Return Split(Form1.ListBox1.Items.Item(riga), " ")(0)
+    End Function
+
+    ' Shows testo on etichetta; an empty value leaves the label as it was.
+    Private Sub mostra(ByVal etichetta As Label, ByVal testo As String)
+        If testo = "" Then Exit Sub
+        etichetta.Text = testo
+        etichetta.Visible = True
+    End Sub
+
+    ' Rows 1 to 6 from the current conditions block.
+    Sub lettura_meteo_attuale()
+        scrivi_riga(1, dati(1), "ico", "Icona meteo")
+        scrivi_riga(2, dati(1), "temp", "Temp. attuale")
+        scrivi_riga(3, dati(1), "umid", "Umidita attuale")
+        scrivi_riga(4, dati(1), "dirv", "Direzione vento")
+        scrivi_riga(5, dati(1), "velv", "Velocità vento")
+        scrivi_riga(6, dati(1), "oss", "Aggiornato alle")
+    End Sub
+
+    ' Rows 1 to 6 from the block of the hourly page (method 1). The block has the fields of the
+    ' current conditions but no time of its own: its hour, after fmod4, is the time.
+    Sub lettura_meteo_attuale_tot()
+        lettura_meteo_attuale()
+        If dati(1) <> "" Then Form1.ListBox1.Items.Item(6) = Mid(dati(1), Len(fmod4) + 1, 2) & ":00 * Aggiornato alle"
+    End Sub
+
+    ' Rows 8 to 11 from the sun and moon block.
+    Sub lettura_sole_luna()
+        scrivi_riga(8, dati(2), "alba", "Sole sorge")
+        scrivi_riga(9, dati(2), "tramonto", "Sole tramonta")
+        scrivi_riga(10, dati(2), "lunasorge", "Luna leva")
+        scrivi_riga(11, dati(2), "lunacala", "Luna cala")
+    End Sub
+
+    ' Rows 13 and 14 from the update block.
+    Sub lettura_aggiornamento()
+        scrivi_riga(13, dati(3), "agg", "Aggiornato alle")
+        scrivi_riga(14, dati(3), "pross", "Prossimo")
+    End Sub
+
+    ' Row 47, the altitude, from the update block (method 0).
+    Sub lettura_alt()
+        scrivi_riga(47, dati(3), "alt", "Altitudine")
+    End Sub
+
+    ' Row 47, the altitude, from the block of the hourly page (method 1).
+    Sub lettura_alt1()
+        scrivi_riga(47, dati(1), "alt", "Altitudine")
+    End Sub
+
+    ' The three forecast days from dati(4) to dati(6): rows 16, 24 and 32 onwards hold the icon
+    ' code, temperature min and max, precipitation and wind direction; rows 43 to 45 the dates,
+    ' the first 10 characters of each block.
+    Sub lettura_primo_giorno_A()
+        Dim date_giorni() As String = {"Data oggi", "Data domani", "Data dopo domani"}
+        For k As Integer = 0 To 2
+            scrivi_riga(16 + 8 * k, dati(4 + k), "ico", "Icona meteo")
+            scrivi_riga(17 + 8 * k, dati(4 + k), "tmin", "Temp. min")
+            scrivi_riga(18 + 8 * k, dati(4 + k), "tmax", "Temp. max")
+            scrivi_riga(19 + 8 * k, dati(4 + k), "prec", "Precipitazione")
+            scrivi_riga(20 + 8 * k, dati(4 + k), "dirv", "Direzione vento")
+            If dati(4 + k) <> "" Then Form1.ListBox1.Items.Item(43 + k) = Left(dati(4 + k), 10) & " * " & date_giorni(k)
+        Next
+    End Sub
+
+    ' Wind min and max and pressure of the three days, from dati(8) to dati(10), in rows 21 to 23,
+    ' 29 to 31 and 37 to 39.
+    Sub lettura_primo_giorno_B()
+        For k As Integer = 0 To 2
+            scrivi_riga(21 + 8 * k, dati(8 + k), "vmin", "Vel. vento min")
+            scrivi_riga(22 + 8 * k, dati(8 + k), "vmax", "Vel. vento max")
+            scrivi_riga(23 + 8 * k, dati(8 + k), "press", "Pressione")
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows the rows of ListBox1 on their labels, then the wind arrows and the weather icons.
+    ''' A row with no value leaves its label as it was.
+    ''' </summary>
+    Sub visualizza_dati()
+        On Error Resume Next
+        Dim temp As String = valore(2)
+        If tip_gra = 1 And IsNumeric(temp) Then temp = Math.Round(Val(temp) * 9 / 5 + 32)
+        mostra(Form1.Label2, temp)
+        mostra(Form1.Label1, valore(3))
+        ' The site gives km/h; Label72 names the unit tip_vel selects.
+        Dim vel As String = valore(5)
+        If IsNumeric(vel) Then
+            Select Case tip_vel
+                Case 1
+                    vel = Math.Round(Val(vel) / 1.609)
+                Case 2
+                    vel = Math.Round(Val(vel) / 3.6)
+            End Select
+        End If
+        mostra(Form1.Label4, vel)
+        mostra(Form1.Label14, valore(6))
+        mostra(Form1.Label17, valore(8))
+        mostra(Form1.Label18, valore(9))
+        mostra(Form1.Label19, valore(10))
+        mostra(Form1.Label20, valore(11))
+        Dim t_min() As Label = {Form1.Label6, Form1.Label55, Form1.Label57}
+        Dim t_max() As Label = {Form1.Label7, Form1.Label56, Form1.Label58}
+        Dim prec() As Label = {Form1.Label26, Form1.Label27, Form1.Label28}
+        Dim giorno() As Label = {Form1.Label54, Form1.Label59, Form1.Label60}
+        For k As Integer = 0 To 2
+            mostra(t_min(k), valore(17 + 8 * k))
+            mostra(t_max(k), valore(18 + 8 * k))
+            mostra(prec(k), valore(19 + 8 * k))
+            ' The day of the month is the start of the date dd/mm/yyyy.
+            Dim data As String = valore(43 + k)
+            If IsNumeric(Left(data, 2)) Then data = Left(data, 2)
+            mostra(giorno(k), data)
+        Next
+        z5 = valore(4)
+        z3 = valore(20)
+        z6 = valore(28)
+        z4 = valore(36)
+        direzione_del_vento()
+        direzione_vento_giornata_oggi()
+        direzione_vento_giornata_domani()
+        direzione_vento_giornata_dopo_domani()
+        lettura_meteo()
+        lettura_meteo_giornata()
+        lettura_meteo_domani()
+        lettura_meteo_dopodomani()
+    End Sub
+
+    ''' <summary>
+    ''' The refresh of the GSM option: the site's GSM page holds every block in one download, and
+    ''' dati() is cut from it with the same markers as aggiorna_meteo, for the same readers.
+    ''' </summary>
+    Public Sub aggiorna_meteo_gsm()
+        mapas()
+        On Error Resume Next
+        If web_on = 0 Or Form1.Label5.Text = "NO CITY" Then Exit Sub
+        prepara_listbox()
+        For i As Integer = 0 To 15
+            dati(i) = ""
+        Next
+        att_met_mod = 0
+        change_metod()
+        Dim wdata As String = DownloadHTMLPage(metgsm & citta_scelta & metgsm1)
+        If wdata Is Nothing Then Exit Sub
+        ' Current conditions, sun and moon, update: from dttmt(1), 3, 5 to the next 2, 4, 6.
+        For k As Integer = 1 To 3
+            a1 = InStr(wdata, dttmt(2 * k - 1))
+            If a1 <> 0 Then
+                a2 = InStr(a1, wdata, dttmt(2 * k))
+                dati(k) = Mid(wdata, a1, a2 - a1)
+            End If
+        Next
+        ' The days, cut as aggiorna_meteo cuts them: from the date before dttmt(8).
+        ddati = 4
+        a1 = InStr(wdata, dttmt(8))
+        While a1 > 10 And ddati < 7
+            a2 = InStr(a1, wdata, dttmt(9)) + 7
+            dati(ddati) = Mid(wdata, a1 - 10, a2 - a1)
+            ddati = ddati + 1
+            a1 = InStr(a1 + 10, wdata, dttmt(8))
+        End While
+        ' Wind and pressure of the days, from dttmt(11) through the 10 characters of dttmt(12).
+        ddati = 8
+        a1 = InStr(wdata, dttmt(10))
+        While a1 <> 0 And ddati < 11 And InStr(a1, wdata, dttmt(11)) <> 0
+            a2 = InStr(a1, wdata, dttmt(11))
+            a3 = InStr(a2, wdata, dttmt(12))
+            dati(ddati) = Mid(wdata, a2, a3 - a2 + 10)
+            ddati = ddati + 1
+            a1 = a3 + 10
+        End While
+        lettura_meteo_attuale()
+        lettura_sole_luna()
+        lettura_aggiornamento()
+        lettura_alt()
+        lettura_primo_giorno_A()
+        lettura_primo_giorno_B()
+        visualizza_dati()
     End Sub
 
 End Module

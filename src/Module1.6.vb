@@ -204,5 +204,28 @@ Partial Module Module1
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The sibling of lettura_meteo_ico2 for today's forecast: ico_meteo1 in PictureBox4, from
+    ''' the same index table.
+    ''' </summary>
+    Sub lettura_meteo_giornata_ico2()
+        Select Case tred
+            Case 0
+                treds = 0
+            Case 1
+                treds = 25
+        End Select
+        Call tip_meteo1()
+        Dim indice As Integer = indice_icona(ico_meteo1)
+        ' An unknown code keeps the picture PictureBox4 already shows.
+        If indice = 0 Then Exit Sub
+        Select Case light_o
+            Case 0
+                Form1.PictureBox4.Image = Form1.ImageList30.Images.Item(indice + treds)
+            Case 1
+                Form1.PictureBox4.Image = Form1.ImageList31.Images.Item(indice + treds)
+        End Select
+    End Sub
+
 #End Region
 End Module

@@ -240,4 +240,23 @@ Partial Module Module1
                 End Select
         End Select
     End Sub
+
+    ' The icon codes of the current conditions and of the three days: the value of rows 1, 16, 24
+    ' and 32 of ListBox1, the code before the first space.
+    Sub tip_meteo()
+        ico_meteo0 = valore(1)
+    End Sub
+
+    Sub tip_meteo1()
+        ico_meteo1 = valore(16)
+    End Sub
+
+    Sub tip_meteo2()
+        ico_meteo2 = valore(24)
+    End Sub
+
+    Sub tip_meteo3()
+        ico_meteo3 = valore(32)
+    End Sub
+
 End Module

@@ -438,4 +438,90 @@ x1:
 
     End Sub
 
+    ''' <summary>
+    ''' Writes every setting to VWS\Set.txt in the layout carica_set reads: lines 0 to 55, a name
+    ''' of 8 characters, then the value from character 9. Variables are written where carica_set
+    ''' reads variables, and True/False or the text of the Form5 control where it reads a control.
+    ''' </summary>
+    Sub salva_set()
+        ' Its own handler: an error here ends the save and never jumps into carica_set's handler.
+        On Error GoTo errore_salva
+        Dim nomi() As String = {"tttip", "ssound", "light_o", "ridotto", "posx", "posy", "sem_top", "langua",
+            "liv_tra", "sel_ski", "tip_gra", "tip_vel", "ico_dir", "dodtoven", "dir_v_at", "wind_fr", "tred",
+            "skin_int", "auto_st", "dat_met", "treds", "check4", "check5", "check14", "check15", "check10",
+            "check8", "check7", "check11", "check12", "radio1", "icMet_sc", "check16", "check17", "vis_tem",
+            "vis_um", "sh_ip", "check18", "spegni", "check19", "dis_not", "check13", "check25", "radio3",
+            "check20", "moon_vis", "check24", "check22", "check23", "check26", "check27", "check28", "check29",
+            "check31", "check30", "text10"}
+        Dim valori() As Object = {tttip, ssound, light_o, ridotto, posx, posy, sempre_top, langua,
+            liv_tra, sel_ski, tip_gra, tip_vel, icona_dir, dodtoven, dir_vento_att, wind_from1, tred,
+            skin_int, auto_st, dat_met, treds, Form5.CheckBox4.Checked, Form5.CheckBox5.Checked,
+            Form5.CheckBox14.Checked, Form5.CheckBox15.Checked, Form5.CheckBox10.Checked,
+            Form5.CheckBox8.Checked, Form5.CheckBox7.Checked, Form5.CheckBox11.Checked,
+            Form5.CheckBox12.Checked, Form5.RadioButton1.Checked, icMet_sc, Form5.CheckBox16.Checked,
+            Form5.CheckBox17.Checked, vis_tem_min, vis_um_min, sh_ip, Form5.CheckBox18.Checked, spegni_dop,
+            Form5.CheckBox19.Checked, disab_not_af, Form5.CheckBox13.Checked, Form5.CheckBox25.Checked,
+            Form5.RadioButton3.Checked, Form5.CheckBox20.Checked, moon_vis, Form5.CheckBox24.Checked,
+            Form5.CheckBox22.Checked, Form5.CheckBox23.Checked, Form5.CheckBox26.Checked,
+            Form5.CheckBox27.Checked, Form5.CheckBox28.Checked, Form5.CheckBox29.Checked,
+            Form5.CheckBox31.Checked, Form5.CheckBox30.Checked, Form5.TextBox10.Text}
+        Dim righe(55) As String
+        For g As Integer = 0 To 55
+            righe(g) = nomi(g).PadRight(8) & valori(g)
+        Next
+        System.IO.Directory.CreateDirectory(aPath & slach & "VWS")
+        System.IO.File.WriteAllLines(aPath & slach & "VWS\Set.txt", righe)
+        Exit Sub
+errore_salva:
+        Resume fine_salva
+fine_salva:
+    End Sub
+
+    ''' <summary>
+    ''' Copies the Form5 controls that mirror module variables into those variables.
+    ''' </summary>
+    Sub get_set()
+        If Form5.CheckBox1.Checked = True Then ssound = 1 Else ssound = 0
+        If Form5.CheckBox9.Checked = True Then auto_st = 1 Else auto_st = 0
+        If Form5.CheckBox28.Checked = True Then v_riico = 1 Else v_riico = 0
+        If Form5.CheckBox29.Checked = True Then v_ribat = 1 Else v_ribat = 0
+        If Form5.CheckBox31.Checked = True Then vtime = 1 Else vtime = 0
+        spegni_dop = Val(Form5.TextBox8.Text)
+        disab_not_af = Val(Form5.TextBox9.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Names the weekdays of today, tomorrow and the day after in Label21, Label23 and Label25:
+    ''' Italian when langua is 0, English when it is 1. Other values leave the labels as they are.
+    ''' </summary>
+    Sub dayweek()
+        Dim nomi() As String
+        Select Case langua
+            Case 0
+                nomi = {"Domenica", "Lunedì", "Martedì", "Mercoledì", "Giovedì", "Venerdì", "Sabato"}
+            Case 1
+                nomi = {"Sunday", "Monday", "Tuesday", "Wednesday", "Thursday", "Friday", "Saturday"}
+            Case Else
+                Exit Sub
+        End Select
+        Form1.Label21.Text = nomi(Today.DayOfWeek)
+        Form1.Label23.Text = nomi(Today.AddDays(1).DayOfWeek)
+        Form1.Label25.Text = nomi(Today.AddDays(2).DayOfWeek)
+        Form1.Label21.Visible = True
+        Form1.Label23.Visible = True
+        Form1.Label25.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Shows the moon clock pictures in place of the day-of-month labels.
+    ''' </summary>
+    Sub Vis_moon_clock()
+        Form1.Label54.Visible = False
+        Form1.Label59.Visible = False
+        Form1.Label60.Visible = False
+        Form1.PictureBox62.Visible = True
+        Form1.PictureBox63.Visible = True
+        Form1.PictureBox64.Visible = True
+    End Sub
+
 End Module
