@@ -1,4 +1,5 @@
 ' Start, settings, options, an empty city and exit (jobs 1, 2, 3 and 7).
+<Collection("Stazione")>
 Public Class AvvioTests
 
     <Fact>

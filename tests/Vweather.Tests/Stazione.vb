@@ -82,3 +82,65 @@ Friend Module Stazione
     End Function
 
 End Module
+
+' The stand-in weather site, served from a copy of stubs/site that a test may change.
+Public Class Sito
+    Implements IDisposable
+
+    Private processo As Process
+    Friend ReadOnly Cartella As String = Path.Combine(Path.GetTempPath(), "vweather-sito-" & Process.GetCurrentProcess().Id)
+
+    Public Sub New()
+        Dim radice = AppDomain.CurrentDomain.BaseDirectory
+        While Not Directory.Exists(Path.Combine(radice, "stubs", "site"))
+            radice = Path.GetDirectoryName(radice.TrimEnd(Path.DirectorySeparatorChar))
+        End While
+        Dim origine = Path.Combine(radice, "stubs", "site")
+        For Each pagina In Directory.GetFiles(origine, "*", SearchOption.AllDirectories)
+            Scrivi(pagina.Substring(origine.Length + 1), File.ReadAllText(pagina))
+        Next
+        Avvia()
+    End Sub
+
+    ' Puts a page on the site, as "attuale/Roma.html".
+    Sub Scrivi(indirizzo As String, testo As String)
+        Dim destinazione = Path.Combine(Cartella, indirizzo)
+        Directory.CreateDirectory(Path.GetDirectoryName(destinazione))
+        File.WriteAllText(destinazione, testo)
+    End Sub
+
+    Sub Avvia()
+        Dim avvio As New ProcessStartInfo("python3", "-m http.server 8765 --bind 127.0.0.1 --directory """ & Cartella & """") With
+            {.UseShellExecute = False, .RedirectStandardError = True, .RedirectStandardOutput = True}
+        processo = Process.Start(avvio)
+        processo.BeginErrorReadLine()
+        processo.BeginOutputReadLine()
+        For tentativo = 1 To 100
+            Try
+                Using prova As New Net.Sockets.TcpClient("127.0.0.1", 8765)
+                    Exit Sub
+                End Using
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+    End Sub
+
+    Sub Ferma()
+        processo.Kill()
+        processo.WaitForExit()
+    End Sub
+
+    ' Stops the site when the tests end, and removes its copy and the settings the tests wrote.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ferma()
+        Directory.Delete(Cartella, True)
+        Directory.Delete(Path.GetDirectoryName(FileImpostazioni), True)
+    End Sub
+
+End Class
+
+<CollectionDefinition("Stazione")>
+Public Class CollezioneStazione
+    Implements ICollectionFixture(Of Sito)
+End Class
