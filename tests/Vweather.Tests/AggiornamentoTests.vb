@@ -1,4 +1,4 @@
-' Choosing a city and refreshing from the stand-in weather site (jobs 3 and 4).
+' Choosing a city and refreshing from the stand-in weather site (jobs 3 to 6).
 <Collection("Stazione")>
 Public Class AggiornamentoTests
 
@@ -86,6 +86,32 @@ Public Class AggiornamentoTests
             sito.Avvia()
         End Try
         Assert.Equal({"14", "13:50", "8"}, Testi(Finestra.Label2, Finestra.Label14, Finestra.Label6))
+    End Sub
+
+    <Fact>
+    Public Sub Pagina_oraria_legge_il_blocco_dell_ora_attuale()
+        ' Midnight counts as hour 24, after the page's last hour.
+        Dim ora = If(Now.Hour = 0, 23, Now.Hour)
+        Avvia()
+        ScegliCitta("Milano")
+        Assert.Equal(1, att_met_mod)
+        Assert.Equal(ora.ToString("00") & ":00", Finestra.Label14.Text)
+        Assert.Equal(CStr(60 + ora), Finestra.Label1.Text)
+        Assert.Equal("120 * Altitudine", Riga(47))
+        Assert.Equal({"07:55", "1", "6"}, Testi(Finestra.Label17, Finestra.Label6, Finestra.Label7))
+    End Sub
+
+    <Fact>
+    Public Sub Opzione_GSM_legge_la_pagina_GSM()
+        Avvia(Impostazioni("radio1 False"))
+        ScegliCitta("Roma")
+        Dim f = Finestra
+        Assert.True(Opzioni.RadioButton2.Checked)
+        Assert.Equal({"15", "58", "22", "14:10"}, Testi(f.Label2, f.Label1, f.Label4, f.Label14))
+        Assert.Equal("14:00 * Aggiornato alle", Riga(13))
+        Assert.Equal({"07:29", "6", "12", "17"}, Testi(f.Label17, f.Label57, f.Label58, f.Label60))
+        Assert.Equal("1021 * Pressione", Riga(39))
+        Assert.Equal("WSW", d_vent)
     End Sub
 
 End Class
