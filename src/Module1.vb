@@ -281,8 +281,8 @@ Partial Module Module1
             Form5.CheckBox20.Checked = False
             Form1.ToolStripMenuItem.Checked = False
         End If
-        moon_vis = Mid$(r(45), 9, 1)
-        If IsNumeric(moon_vis) = True Then
+        moon_vis = Val(Mid$(r(45), 9, 1))
+        If IsNumeric(Mid$(r(45), 9, 1)) = True Then
             moon_vis = Mid$(r(45), 9, 1)
             ' Only the value 1 shows the moon clock. A value of 0 leaves the controls as they are.
             If moon_vis = 1 Then
@@ -348,8 +348,8 @@ Partial Module Module1
         ' A non-numeric value puts 30 in the box and rewrites the file.
         If IsNumeric(Mid(r(55), 9)) = True Then Form5.TextBox10.Text = Mid$(r(55), 9) Else Form5.TextBox10.Text = "30" : salva_set()
 
-        sel_ski = Mid$(r(9), 9, 1)
-        If IsNumeric(sel_ski) Then
+        sel_ski = Val(Mid$(r(9), 9, 1))
+        If IsNumeric(Mid$(r(9), 9, 1)) Then
             sel_ski = Mid$(r(9), 9, 1)
         Else
             sel_ski = 1

@@ -31,17 +31,20 @@ Public Class AvvioTests
 
     <Fact>
     Public Sub File_illeggibile_prende_i_predefiniti_e_lo_riscrive()
-        ' One garbled numeric line: that setting takes its default and the file is rewritten.
-        Avvia(Impostazioni("tip_gra x", "tip_vel 2"))
+        ' Garbled numeric lines: each takes its default, the other settings stay and the file is
+        ' rewritten.
+        Avvia(Impostazioni("tip_gra x", "moon_vis x", "sel_ski x", "tip_vel 2"))
         Assert.Equal("0", tip_gra)
-        Assert.Equal("tip_gra 0", File.ReadAllLines(FileImpostazioni)(10))
-        Assert.Equal("M/S", Finestra.Label72.Text)
-        ' A file that is not a settings file at all: every default, written back in full.
-        Avvia("not a settings file")
         Dim righe = File.ReadAllLines(FileImpostazioni)
+        Assert.Equal({"tip_gra 0", "moon_vis0", "sel_ski 1"}, {righe(10), righe(45), righe(9)})
+        Assert.Equal("M/S", Finestra.Label72.Text)
+        ' A file that is not a settings file at all: its lines read as empty, each checked setting
+        ' takes its default, and the file is written back in full.
+        Avvia("not a settings file")
+        righe = File.ReadAllLines(FileImpostazioni)
         Assert.Equal(56, righe.Length)
         Assert.Equal("sel_ski 1", righe(9))
-        Assert.Equal("ico_dir 2", righe(12))
+        Assert.Equal("text10  30", righe(55))
         Assert.Equal("KMH", Finestra.Label72.Text)
     End Sub
 
