@@ -135,9 +135,10 @@ Partial Module Module1
                     If InStr(Form1.TextBox1.Text, fmod5) <> 0 Then
                         att_mod = 1
                         ' The page holds the fmod5 marker, so the whole refresh reruns with
-                        ' att_mod = 1, taking the Case 1 download. When that call returns, this
-                        ' call carries on with its own remaining steps.
+                        ' att_mod = 1, taking the Case 1 download. That call does the whole
+                        ' refresh, so this call ends when it returns.
                         aggiorna_meteo()
+                        Exit Sub
                     End If
 
                     If InStr(Form1.TextBox1.Text, dttmt(1)) <> 0 Then
@@ -185,9 +186,8 @@ Partial Module Module1
                 Form1.RichTextBox1.Text = Form1.RichTextBox1.Text & vbCrLf
                 Form1.RichTextBox1.Text = Form1.RichTextBox1.Text & vbCrLf
 
-                ' These are the first two characters of the current time as text, for example "14"
-                ' from "14:30:05".
-                Dim orario As String = Mid(TimeOfDay, 1, 2)
+                ' The current hour as two digits, for example "14" at 14:30:05.
+                Dim orario As String = Format(TimeOfDay, "HH")
                 Dim simbs As String = fmod4
 
                 If wdata IsNot Nothing Then

@@ -95,6 +95,8 @@ Public Class AggiornamentoTests
         Avvia()
         ScegliCitta("Milano")
         Assert.Equal(1, att_met_mod)
+        ' The hourly refresh takes the place of the first one: the other pages are read once.
+        Assert.Equal(1, Split(Finestra.RichTextBox1.Text, "vento min e max").Length - 1)
         Assert.Equal(ora.ToString("00") & ":00", Finestra.Label14.Text)
         Assert.Equal(CStr(60 + ora), Finestra.Label1.Text)
         Assert.Equal("120 * Altitudine", Riga(47))
