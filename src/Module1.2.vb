@@ -41,9 +41,8 @@ Partial Module Module1
                 If tred = 1 Then
                     icona_con_att = 64
                 Else
-                    ' Only dir_vento_att is reset here. icona_con_att is not assigned in this
-                    ' branch during this call.
                     dir_vento_att = 0
+                    icona_con_att = 0
                     salva_set()
                 End If
         End Select
