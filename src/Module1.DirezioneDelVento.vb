@@ -8,17 +8,18 @@ Partial Module Module1
     ''' Compass point read by direzione_del_vento. Only the 16 upper-case abbreviations N through
     ''' NNW match; any other text leaves the code and the icon unchanged.
     ''' </summary>
-    Public z5 As String
+    Public direzione_attuale As String
     Public icona_con_att As Integer
     Public d_vent As String
     ''' <summary>
     ''' Direction code 1 to 16, going clockwise from N = 1 to NNW = 16. It keeps its old value when
-    ''' z5 is not recognised.
+    ''' direzione_attuale is not recognised.
     ''' </summary>
     Public test_dir_vento As Integer
     ''' <summary>
-    ''' Sets d_vent and test_dir_vento from z5, then shows the arrow icon in PictureBox2. The image
-    ''' index is the block offset plus a position from 1 to 16, so index 0 of a list is never shown.
+    ''' Sets d_vent and test_dir_vento from direzione_attuale, then shows the arrow icon in
+    ''' PictureBox2. The image index is the block offset plus a position from 1 to 16, so index 0
+    ''' of a list is never shown.
     ''' </summary>
     Sub direzione_del_vento()
         ' Any runtime error ends the sub silently, for example an image index past the end of the
@@ -48,7 +49,7 @@ Partial Module Module1
         End Select
         ' The codes follow the compass order, so a code can be read as a position on a 16-point
         ' rose.
-        Select Case z5
+        Select Case direzione_attuale
             Case "N"
                 d_vent = "N"
                 test_dir_vento = 1
@@ -106,7 +107,7 @@ Partial Module Module1
                     Case 0
                         ' Orientation 0 rotates by 8: N shows position 9 and S shows position 1.
                         ' For example, SW in style 2 gives 3 + 32 = 35.
-                        Select Case z5
+                        Select Case direzione_attuale
                             Case "N"
                                 Form1.PictureBox2.Image = Form1.ImageList5.Images(9 + icona_con_att)
                             Case "NNE"
@@ -144,7 +145,7 @@ Partial Module Module1
                     Case 1
                         ' Orientation 1 maps the direction code straight to its position. For
                         ' example, NE in style 1 gives 3 + 16 = 19.
-                        Select Case z5
+                        Select Case direzione_attuale
                             Case "N"
                                 Form1.PictureBox2.Image = Form1.ImageList5.Images(1 + icona_con_att)
                             Case "NNE"
@@ -186,7 +187,7 @@ Partial Module Module1
             Case 1
                 Select Case wind_from1
                     Case 0
-                        Select Case z5
+                        Select Case direzione_attuale
                             Case "N"
                                 Form1.PictureBox2.Image = Form1.ImageList25.Images(9 + icona_con_att)
                             Case "NNE"
@@ -222,7 +223,7 @@ Partial Module Module1
 
                         End Select
                     Case 1
-                        Select Case z5
+                        Select Case direzione_attuale
                             Case "N"
                                 Form1.PictureBox2.Image = Form1.ImageList25.Images(1 + icona_con_att)
                             Case "NNE"

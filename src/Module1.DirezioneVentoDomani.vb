@@ -1,9 +1,9 @@
 Partial Module Module1
-    Public z6 As String
+    Public direzione_domani As String
  ''' <summary>
- ''' Picks tomorrow's wind-direction icon for PictureBox8 from z6, light_o, wind_from1 and
- ''' icona_dir, and copies z6 into d_vent_ogg(2). If z6, light_o or wind_from1 matches no case, the
- ''' picture keeps its previous image.
+ ''' Picks tomorrow's wind-direction icon for PictureBox8 from direzione_domani, light_o,
+ ''' wind_from1 and icona_dir, and copies direzione_domani into d_vent_ogg(2). If direzione_domani,
+ ''' light_o or wind_from1 matches no case, the picture keeps its previous image.
  ''' </summary>
  Public Sub direzione_vento_giornata_domani()
         ' Any runtime error jumps to the fallback at the end. For example, a missing d_vent_ogg
@@ -29,10 +29,10 @@ Partial Module Module1
             Case 3
                 icona_con = 48
         End Select
-        ' Only the 16 listed compass points are stored. Any other z6, including Nothing, leaves
-        ' d_vent_ogg(2) unchanged. This happens before the image lookup, so the stored point
-        ' survives a later image failure.
-        Select Case z6
+        ' Only the 16 listed compass points are stored. Any other direzione_domani, including
+        ' Nothing, leaves d_vent_ogg(2) unchanged. This happens before the image lookup, so the
+        ' stored point survives a later image failure.
+        Select Case direzione_domani
             Case "N"
                 d_vent_ogg(2) = "N"
             Case "NNE"
@@ -76,7 +76,7 @@ Partial Module Module1
                 ' 1.
                 Select Case wind_from1
                     Case 0
-                        Select Case z6
+                        Select Case direzione_domani
                             Case "N"
       Form1.PictureBox8.Image = Form1.ImageList2.Images(9 + icona_con)
                             Case "NNE"
@@ -113,7 +113,7 @@ Partial Module Module1
                     ' With wind_from1 1 the images run in compass order: N is 1 + offset, up to
                     ' NNW at 16 + offset.
                     Case 1
-                        Select Case z6
+                        Select Case direzione_domani
                             Case "N"
                                 Form1.PictureBox8.Image = Form1.ImageList2.Images(1 + icona_con)
                             Case "NNE"
@@ -153,7 +153,7 @@ Partial Module Module1
             Case 1
                 Select Case wind_from1
                     Case 0
-                        Select Case z6
+                        Select Case direzione_domani
                             Case "N"
            Form1.PictureBox8.Image = Form1.ImageList26.Images(9 + icona_con)
                             Case "NNE"
@@ -188,7 +188,7 @@ Partial Module Module1
                                 Form1.PictureBox8.Image = Form1.ImageList26.Images(8 + icona_con)
                         End Select
                     Case 1
-                        Select Case z6
+                        Select Case direzione_domani
                             Case "N"
                                 Form1.PictureBox8.Image = Form1.ImageList26.Images(1 + icona_con)
                             Case "NNE"

@@ -1,10 +1,10 @@
 Partial Module Module1
-    Public z4 As String
+    Public direzione_dopo_domani As String
 
     ''' <summary>
     ''' Updates the wind arrow icon and label for the day after tomorrow. Its inputs are the module
-    ''' fields z4, icona_dir, light_o and wind_from1. It only assigns d_vent_ogg(3) and PictureBox9,
-    ''' and it returns nothing.
+    ''' fields direzione_dopo_domani, icona_dir, light_o and wind_from1. It only assigns
+    ''' d_vent_ogg(3) and PictureBox9, and it returns nothing.
     ''' </summary>
     Public Sub direzione_vento_giornata_dopo_domani()
 
@@ -33,8 +33,8 @@ Partial Module Module1
         End Select
 
         ' d_vent_ogg(3) is written only for one of the 16 compass labels in upper case. Any other
-        ' z4, including an empty one, leaves the previous label in place.
-        Select Case z4
+        ' direzione_dopo_domani, including an empty one, leaves the previous label in place.
+        Select Case direzione_dopo_domani
             Case "N"
                 d_vent_ogg(3) = "N"
             Case "NNE"
@@ -78,7 +78,7 @@ Partial Module Module1
                     ' 16-point rose, so the arrow points the opposite way. For example, N uses
                     ' slot 9, the same image that S uses under wind_from1 = 1.
                     Case 0
-                        Select Case z4
+                        Select Case direzione_dopo_domani
                             Case "N"
                                 Form1.PictureBox9.Image = Form1.ImageList2.Images(9 + icona_con)
                             Case "NNE"
@@ -116,7 +116,7 @@ Partial Module Module1
                     ' 16. For example, icona_dir 2 with "E" gives index 5 + 32 = 37. Any value
                     ' other than 0 or 1 leaves the image unchanged.
                     Case 1
-                        Select Case z4
+                        Select Case direzione_dopo_domani
                             Case "N"
                                 Form1.PictureBox9.Image = Form1.ImageList2.Images(1 + icona_con)
                             Case "NNE"
@@ -158,7 +158,7 @@ Partial Module Module1
             Case 1
                 Select Case wind_from1
                     Case 0
-                        Select Case z4
+                        Select Case direzione_dopo_domani
                             Case "N"
                                 Form1.PictureBox9.Image = Form1.ImageList26.Images(9 + icona_con)
                             Case "NNE"
@@ -193,7 +193,7 @@ Partial Module Module1
                                 Form1.PictureBox9.Image = Form1.ImageList26.Images(8 + icona_con)
                         End Select
                     Case 1
-                        Select Case z4
+                        Select Case direzione_dopo_domani
                             Case "N"
                                 Form1.PictureBox9.Image = Form1.ImageList26.Images(1 + icona_con)
                             Case "NNE"

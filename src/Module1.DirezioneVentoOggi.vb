@@ -8,7 +8,7 @@ Imports System.Media
 Imports System.Xml.Serialization
 
 Partial Module Module1
-    Public z3 As String
+    Public direzione_oggi As String
     ' direzione vento in giornata
     Public icona_con As Integer
     ''' <summary>
@@ -33,8 +33,8 @@ Partial Module Module1
         End If
 
         ' Each icon style is a block of 16 images in the list, so the style number times 16 is the
-        ' offset. Example: icona_dir = 2, z3 = "E", wind_from1 = 1 gives 5 + 32 = 37. Values other
-        ' than 0 to 3 leave icona_con as it was on the previous call.
+        ' offset. Example: icona_dir = 2, direzione_oggi = "E", wind_from1 = 1 gives 5 + 32 = 37.
+        ' Values other than 0 to 3 leave icona_con as it was on the previous call.
         Select Case icona_dir
             Case 0
                 icona_con = 0
@@ -48,7 +48,7 @@ Partial Module Module1
         ' This runs before any image is chosen, so if d_vent_ogg has no element 1 the error
         ' handler skips the icon update as well. Codes outside the sixteen listed leave
         ' d_vent_ogg(1) unchanged.
-        Select Case z3
+        Select Case direzione_oggi
             Case "N"
                 d_vent_ogg(1) = "N"
             Case "NNE"
@@ -95,9 +95,9 @@ Partial Module Module1
                     ' compass) away from the wind_from1 = 1 mapping, so the arrow is reversed: N
                     ' takes image 9, the one S takes under 1.
                     Case 0
-                        ' z3 must match one of the sixteen codes exactly; anything else, including
-                        ' an empty string, assigns no image.
-                        Select Case z3
+                        ' direzione_oggi must match one of the sixteen codes exactly; anything
+                        ' else, including an empty string, assigns no image.
+                        Select Case direzione_oggi
                             Case "N"
                                 ' Indexes within a block run 1 to 16 and image 0 is never picked,
                                 ' so style 3 reaches index 64 and each list needs at least 65
@@ -136,7 +136,7 @@ Partial Module Module1
                         End Select
 
                     Case 1
-                        Select Case z3
+                        Select Case direzione_oggi
                             Case "N"
                                 Form1.PictureBox7.Image = Form1.ImageList2.Images(1 + icona_con)
                             Case "NNE"
@@ -176,7 +176,7 @@ Partial Module Module1
                 'direzione vento
                 Select Case wind_from1
                     Case 0
-                        Select Case z3
+                        Select Case direzione_oggi
                             Case "N"
                                 Form1.PictureBox7.Image = Form1.ImageList26.Images(9 + icona_con)
                             Case "NNE"
@@ -212,7 +212,7 @@ Partial Module Module1
                         End Select
 
                     Case 1
-                        Select Case z3
+                        Select Case direzione_oggi
                             Case "N"
                                 Form1.PictureBox7.Image = Form1.ImageList26.Images(1 + icona_con)
                             Case "NNE"
