@@ -4,7 +4,7 @@ Partial Module Module1
     ' 4 to 6 the three forecast days, 8 to 10 their wind and pressure.
     Public dati(15) As String
     ' Page markers, set by mapas.
-    Public dttmt(12) As String
+    Public marcatori(12) As String
     Public a1 As Integer
     Public a2 As Integer
     Public a3 As Integer
@@ -33,10 +33,10 @@ Partial Module Module1
     Public mete1 As String
     Public metgsm As String
     Public metgsm1 As String
-    Public fmod2 As String
-    Public fmod3 As String
-    Public fmod4 As String
-    Public fmod5 As String
+    Public pagina_oraria As String
+    Public fine_ora As String
+    Public inizio_ora As String
+    Public link_orario As String
 
     Public Sub aggiorna_meteo()
         ' The GSM option has its own refresh, and nothing below runs for it.
@@ -97,7 +97,7 @@ Partial Module Module1
         Dim wdata As String = Nothing
 
         ' A request for the alternate method is used by one run only. The next refresh goes back
-        ' to method 0 unless the page again shows fmod5.
+        ' to method 0 unless the page again shows link_orario.
         If att_mod = 0 Then
             att_met_mod = 0
         Else
@@ -132,24 +132,24 @@ Partial Module Module1
                     Form1.PictureBox13.Visible = False
                     Threading.Thread.Sleep(150)
 
-                    If InStr(Form1.TextBox1.Text, fmod5) <> 0 Then
+                    If InStr(Form1.TextBox1.Text, link_orario) <> 0 Then
                         att_mod = 1
-                        ' The page holds the fmod5 marker, so the whole refresh reruns with
+                        ' The page holds the link_orario marker, so the whole refresh reruns with
                         ' att_mod = 1, taking the Case 1 download. That call does the whole
                         ' refresh, so this call ends when it returns.
                         aggiorna_meteo()
                         Exit Sub
                     End If
 
-                    If InStr(Form1.TextBox1.Text, dttmt(1)) <> 0 Then
+                    If InStr(Form1.TextBox1.Text, marcatori(1)) <> 0 Then
 
-                        a1 = InStr(Form1.TextBox1.Text, dttmt(1))
+                        a1 = InStr(Form1.TextBox1.Text, marcatori(1))
 
-                        If InStr(Form1.TextBox1.Text, dttmt(2)) <> 0 Then
+                        If InStr(Form1.TextBox1.Text, marcatori(2)) <> 0 Then
 
-                            ' The end marker is searched from a1. If dttmt(2) occurs only before
+                            ' The end marker is searched from a1. If marcatori(2) occurs only before
                             ' a1, a2 is 0 and the Mid below fails.
-                            a2 = InStr(a1, Form1.TextBox1.Text, dttmt(2))
+                            a2 = InStr(a1, Form1.TextBox1.Text, marcatori(2))
                             Form1.RichTextBox1.Text = Form1.RichTextBox1.Text & Mid(Form1.TextBox1.Text, a1, a2 - a1)
                             Form1.RichTextBox1.Text = Form1.RichTextBox1.Text & vbCrLf
                             Form1.RichTextBox1.Text = Form1.RichTextBox1.Text & vbCrLf
@@ -175,7 +175,7 @@ Partial Module Module1
                 att_mod = 0
                 Form1.RichTextBox3.Text = ""
 
-                stringa = fmod2 & citta_scelta
+                stringa = pagina_oraria & citta_scelta
                 wdata = DownloadHTMLPage(stringa)
                 Form1.TextBox1.Text = ""
 
@@ -188,7 +188,7 @@ Partial Module Module1
 
                 ' The current hour as two digits, for example "14" at 14:30:05.
                 Dim orario As String = Format(TimeOfDay, "HH")
-                Dim simbs As String = fmod4
+                Dim simbs As String = inizio_ora
 
                 If wdata IsNot Nothing Then
                     Form1.TextBox1.Text = wdata
@@ -199,9 +199,9 @@ Partial Module Module1
 
                 For i = 1 To Len(Form1.TextBox1.Text)
 
-                    ' The slice is exactly 10 characters, so simbs (fmod4) can only match if it is
-                    ' 10 characters long. The two characters after it must be numeric to count as
-                    ' an hour label.
+                    ' The slice is exactly 10 characters, so simbs (inizio_ora) can only match if
+                    ' it is 10 characters long. The two characters after it must be numeric to
+                    ' count as an hour label.
                     If Mid(Form1.TextBox1.Text, i, 10) = simbs Then
 
                         ' inizio controllo ora
@@ -291,7 +291,7 @@ procced:
 
                     Application.DoEvents()
                     a1 = InStr(Form1.TextBox1.Text, stringarr)
-                    a2 = InStr(a1, Form1.TextBox1.Text, fmod3)
+                    a2 = InStr(a1, Form1.TextBox1.Text, fine_ora)
 
                     If a2 <> 0 Then
 
@@ -342,10 +342,10 @@ fine_caso1:
             Form1.PictureBox13.Visible = False
             Threading.Thread.Sleep(150)
 
-            If InStr(Form1.TextBox1.Text, dttmt(3)) <> 0 Then
+            If InStr(Form1.TextBox1.Text, marcatori(3)) <> 0 Then
 
-                a1 = InStr(Form1.TextBox1.Text, dttmt(3))
-                a2 = InStr(a1, Form1.TextBox1.Text, dttmt(4))
+                a1 = InStr(Form1.TextBox1.Text, marcatori(3))
+                a2 = InStr(a1, Form1.TextBox1.Text, marcatori(4))
 
                 If a2 <> 0 Then
 
@@ -392,10 +392,10 @@ fine_caso1:
             Form1.PictureBox13.Visible = False
             Threading.Thread.Sleep(150)
 
-            If InStr(Form1.TextBox1.Text, dttmt(5)) <> 0 Then
+            If InStr(Form1.TextBox1.Text, marcatori(5)) <> 0 Then
 
-                a1 = InStr(Form1.TextBox1.Text, dttmt(5))
-                a2 = InStr(a1, Form1.TextBox1.Text, dttmt(6))
+                a1 = InStr(Form1.TextBox1.Text, marcatori(5))
+                a2 = InStr(a1, Form1.TextBox1.Text, marcatori(6))
 
                 If a2 <> 0 Then
 
@@ -412,10 +412,10 @@ fine_caso1:
 
         End If
 
-        If InStr(Form1.TextBox1.Text, dttmt(5)) <> 0 Then
-            a1 = InStr(Form1.TextBox1.Text, dttmt(5))
+        If InStr(Form1.TextBox1.Text, marcatori(5)) <> 0 Then
+            a1 = InStr(Form1.TextBox1.Text, marcatori(5))
 
-            If InStr(a1, Form1.TextBox1.Text, dttmt(7)) <> 0 Then
+            If InStr(a1, Form1.TextBox1.Text, marcatori(7)) <> 0 Then
 
             End If
         Else
@@ -452,23 +452,23 @@ fine_caso1:
             Form1.PictureBox13.Visible = False
             Threading.Thread.Sleep(150)
 
-            If InStr(Form1.TextBox1.Text, dttmt(2)) Then
+            If InStr(Form1.TextBox1.Text, marcatori(2)) Then
 
-                a1 = InStr(Form1.TextBox1.Text, dttmt(2))
+                a1 = InStr(Form1.TextBox1.Text, marcatori(2))
                 tot_giorni = 0
                 Form1.RichTextBox2.Text = Form1.TextBox1.Text
 
                 For i = 1 To Len(Form1.TextBox1.Text)
 
-                    ' dttmt(8) is compared on a 10-character slice, so it must be 10 characters
+                    ' marcatori(8) is compared on a 10-character slice, so it must be 10 characters
                     ' long to ever match.
-                    If Mid(Form1.TextBox1.Text, i, 10) = dttmt(8) Then
-                        If InStr(i, Form1.TextBox1.Text, dttmt(9)) <> 0 Then
-                            a2 = InStr(i, Form1.TextBox1.Text, dttmt(9)) + 7
-                            ' The slice starts 10 characters before the dttmt(8) marker and ends
-                            ' 11 before a2. Example: i = 100 and dttmt(9) at 150 gives a2 = 157, a
-                            ' length of 57, and characters 90 to 146. If i <= 10 the start is not
-                            ' positive and the error is passed over.
+                    If Mid(Form1.TextBox1.Text, i, 10) = marcatori(8) Then
+                        If InStr(i, Form1.TextBox1.Text, marcatori(9)) <> 0 Then
+                            a2 = InStr(i, Form1.TextBox1.Text, marcatori(9)) + 7
+                            ' The slice starts 10 characters before the marcatori(8) marker and
+                            ' ends 11 before a2. Example: i = 100 and marcatori(9) at 150 gives
+                            ' a2 = 157, a length of 57, and characters 90 to 146. If i <= 10 the
+                            ' start is not positive and the error is passed over.
                             dati(ddati) = Mid(Form1.TextBox1.Text, i - 10, a2 - i)
 
                             Form1.RichTextBox1.Text = Form1.RichTextBox1.Text & Mid(Form1.TextBox1.Text, i - 10, a2 - i)
@@ -533,23 +533,24 @@ fine_caso1:
             Form1.PictureBox13.Visible = False
             Threading.Thread.Sleep(150)
 
-            If InStr(Form1.TextBox1.Text, dttmt(10)) <> 0 Then
+            If InStr(Form1.TextBox1.Text, marcatori(10)) <> 0 Then
 
-                a1 = InStr(Form1.TextBox1.Text, dttmt(10))
+                a1 = InStr(Form1.TextBox1.Text, marcatori(10))
                 tot_giorni = 0
 
                 For i = a1 To Len(Form1.TextBox1.Text)
-                    ' The loop counter is not used. Each hit moves a1 past the block. If dttmt(12)
-                    ' is missing, a1 stays put and the For bound alone limits the repeats.
-                    If InStr(a1, Form1.TextBox1.Text, dttmt(11)) <> 0 Then
-                        a2 = InStr(a1, Form1.TextBox1.Text, dttmt(11))
-                        If InStr(a2, Form1.TextBox1.Text, dttmt(12)) <> 0 Then
-                            a3 = InStr(a2, Form1.TextBox1.Text, dttmt(12))
+                    ' The loop counter is not used. Each hit moves a1 past the block. If
+                    ' marcatori(12) is missing, a1 stays put and the For bound alone limits the
+                    ' repeats.
+                    If InStr(a1, Form1.TextBox1.Text, marcatori(11)) <> 0 Then
+                        a2 = InStr(a1, Form1.TextBox1.Text, marcatori(11))
+                        If InStr(a2, Form1.TextBox1.Text, marcatori(12)) <> 0 Then
+                            a3 = InStr(a2, Form1.TextBox1.Text, marcatori(12))
 
-                            ' The slice runs from the dttmt(11) match through the 10th character
-                            ' counted from the start of the dttmt(12) match. Example: a2 = 200 and
-                            ' a3 = 260 gives a length of 70, characters 200 to 269, and the next
-                            ' search starts at 270.
+                            ' The slice runs from the marcatori(11) match through the 10th
+                            ' character counted from the start of the marcatori(12) match.
+                            ' Example: a2 = 200 and a3 = 260 gives a length of 70, characters 200
+                            ' to 269, and the next search starts at 270.
                             dati(ddati) = Mid(Form1.TextBox1.Text, a2, a3 - a2 + 10)
                             Form1.RichTextBox1.Text = Form1.RichTextBox1.Text & Mid(Form1.TextBox1.Text, a2, a3 - a2 + 10)
                             Form1.RichTextBox1.Text = Form1.RichTextBox1.Text & vbCrLf
@@ -628,28 +629,29 @@ fine_caso1:
         mete1 = ".html"
         metgsm = sito & "gsm/"
         metgsm1 = ".html"
-        fmod2 = sito & "orario/"
-        dttmt(1) = "<div class=""attuale"">"
-        dttmt(2) = "</div>"
-        dttmt(3) = "<div class=""astro"">"
-        dttmt(4) = "</div>"
-        dttmt(5) = "<div class=""aggiornamento"">"
-        dttmt(6) = "</div>"
+        pagina_oraria = sito & "orario/"
+        marcatori(1) = "<div class=""attuale"">"
+        marcatori(2) = "</div>"
+        marcatori(3) = "<div class=""astro"">"
+        marcatori(4) = "</div>"
+        marcatori(5) = "<div class=""aggiornamento"">"
+        marcatori(6) = "</div>"
         ' The altitude field of the update block.
-        dttmt(7) = "class=""alt"">"
+        marcatori(7) = "class=""alt"">"
         ' A forecast day: its date (10 characters, dd/mm/yyyy) just before this 10-character
         ' marker, its fields, then the end of the day.
-        dttmt(8) = "<!--gio-->"
-        dttmt(9) = "</li>"
+        marcatori(8) = "<!--gio-->"
+        marcatori(9) = "</li>"
         ' The wind page, and each of its days; the day's end marker is 10 characters long.
-        dttmt(10) = "<div class=""vento"">"
-        dttmt(11) = "<section>"
-        dttmt(12) = "</section>"
-        ' The hourly page: each hour starts with fmod4 (10 characters) and its two digits, and
-        ' ends with fmod3. A current page holding fmod5 sends the refresh to the hourly page.
-        fmod3 = "</tr>"
-        fmod4 = "data-ora="""
-        fmod5 = "<a class=""orario"""
+        marcatori(10) = "<div class=""vento"">"
+        marcatori(11) = "<section>"
+        marcatori(12) = "</section>"
+        ' The hourly page: each hour starts with inizio_ora (10 characters) and its two digits,
+        ' and ends with fine_ora. A current page holding link_orario sends the refresh to the
+        ' hourly page.
+        fine_ora = "</tr>"
+        inizio_ora = "data-ora="""
+        link_orario = "<a class=""orario"""
     End Sub
 
     ''' <summary>
@@ -730,10 +732,10 @@ nessuna_pagina:
     End Sub
 
     ' Rows 1 to 6 from the block of the hourly page (method 1). The block has the fields of the
-    ' current conditions but no time of its own: its hour, after fmod4, is the time.
+    ' current conditions but no time of its own: its hour, after inizio_ora, is the time.
     Sub lettura_meteo_attuale_tot()
         lettura_meteo_attuale()
-        If dati(1) <> "" Then Form1.ListBox1.Items.Item(6) = Mid(dati(1), Len(fmod4) + 1, 2) & ":00 * Aggiornato alle"
+        If dati(1) <> "" Then Form1.ListBox1.Items.Item(6) = Mid(dati(1), Len(inizio_ora) + 1, 2) & ":00 * Aggiornato alle"
     End Sub
 
     ' Rows 8 to 11 from the sun and moon block.
@@ -854,29 +856,30 @@ nessuna_pagina:
         change_metod()
         Dim wdata As String = DownloadHTMLPage(metgsm & citta_scelta & metgsm1)
         If wdata Is Nothing Then Exit Sub
-        ' Current conditions, sun and moon, update: from dttmt(1), 3, 5 to the next 2, 4, 6.
+        ' Current conditions, sun and moon, update: from marcatori(1), 3, 5 to the next 2, 4, 6.
         For k As Integer = 1 To 3
-            a1 = InStr(wdata, dttmt(2 * k - 1))
+            a1 = InStr(wdata, marcatori(2 * k - 1))
             If a1 <> 0 Then
-                a2 = InStr(a1, wdata, dttmt(2 * k))
+                a2 = InStr(a1, wdata, marcatori(2 * k))
                 dati(k) = Mid(wdata, a1, a2 - a1)
             End If
         Next
-        ' The days, cut as aggiorna_meteo cuts them: from the date before dttmt(8).
+        ' The days, cut as aggiorna_meteo cuts them: from the date before marcatori(8).
         ddati = 4
-        a1 = InStr(wdata, dttmt(8))
+        a1 = InStr(wdata, marcatori(8))
         While a1 > 10 And ddati < 7
-            a2 = InStr(a1, wdata, dttmt(9)) + 7
+            a2 = InStr(a1, wdata, marcatori(9)) + 7
             dati(ddati) = Mid(wdata, a1 - 10, a2 - a1)
             ddati = ddati + 1
-            a1 = InStr(a1 + 10, wdata, dttmt(8))
+            a1 = InStr(a1 + 10, wdata, marcatori(8))
         End While
-        ' Wind and pressure of the days, from dttmt(11) through the 10 characters of dttmt(12).
+        ' Wind and pressure of the days, from marcatori(11) through the 10 characters of
+        ' marcatori(12).
         ddati = 8
-        a1 = InStr(wdata, dttmt(10))
-        While a1 <> 0 And ddati < 11 And InStr(a1, wdata, dttmt(11)) <> 0
-            a2 = InStr(a1, wdata, dttmt(11))
-            a3 = InStr(a2, wdata, dttmt(12))
+        a1 = InStr(wdata, marcatori(10))
+        While a1 <> 0 And ddati < 11 And InStr(a1, wdata, marcatori(11)) <> 0
+            a2 = InStr(a1, wdata, marcatori(11))
+            a3 = InStr(a2, wdata, marcatori(12))
             dati(ddati) = Mid(wdata, a2, a3 - a2 + 10)
             ddati = ddati + 1
             a1 = a3 + 10
