@@ -188,7 +188,6 @@ Partial Module Module1
 
                 ' The current hour as two digits, for example "14" at 14:30:05.
                 Dim orario As String = Format(TimeOfDay, "HH")
-                Dim simbs As String = inizio_ora
 
                 If wdata IsNot Nothing Then
                     Form1.TextBox1.Text = wdata
@@ -199,10 +198,10 @@ Partial Module Module1
 
                 For i = 1 To Len(Form1.TextBox1.Text)
 
-                    ' The slice is exactly 10 characters, so simbs (inizio_ora) can only match if
-                    ' it is 10 characters long. The two characters after it must be numeric to
+                    ' The slice is exactly 10 characters, so inizio_ora can only match if it is
+                    ' 10 characters long. The two characters after it must be numeric to
                     ' count as an hour label.
-                    If Mid(Form1.TextBox1.Text, i, 10) = simbs Then
+                    If Mid(Form1.TextBox1.Text, i, 10) = inizio_ora Then
 
                         ' inizio controllo ora
 
@@ -221,18 +220,18 @@ Partial Module Module1
 
                 For i = 0 To Form1.ListBox3.Items.Count - 1
 
-                    Dim D_B_intrent As Boolean = False
+                    Dim gia_presente As Boolean = False
 
                     For b As Integer = 0 To i - 1
 
                         If Form1.ListBox3.Items.Item(i) = Form1.ListBox3.Items.Item(b) Then
-                            D_B_intrent = True
+                            gia_presente = True
                             Exit For
                         End If
 
                     Next
 
-                    If D_B_intrent = False Then
+                    If gia_presente = False Then
                         coll.Add(Form1.ListBox3.Items.Item(i))
                     End If
 
@@ -244,7 +243,7 @@ Partial Module Module1
 
                 ' *********************
 
-                Dim stringarr As String
+                Dim inizio_blocco As String
 
                 ' Midnight compares as 24 and not 0, so it does not fall below every listed hour.
                 If orario = "00" Then
@@ -258,13 +257,13 @@ Partial Module Module1
                         GoTo fine_caso1
 
                     Case 1
-                        stringarr = simbs & Form1.ListBox3.Items.Item(0)
+                        inizio_blocco = inizio_ora & Form1.ListBox3.Items.Item(0)
 
                     Case Is > 1
 
                         For i = 0 To Form1.ListBox3.Items.Count - 1
                             If orario = Form1.ListBox3.Items.Item(i) Then
-                                stringarr = simbs & Form1.ListBox3.Items.Item(i)
+                                inizio_blocco = inizio_ora & Form1.ListBox3.Items.Item(i)
                                 GoTo procced
                             End If
                         Next
@@ -273,12 +272,12 @@ Partial Module Module1
                         ' label in list order that is numerically below the current hour is kept.
                         ' An exact match was already taken above.
                         If Val(orario) < Val(Form1.ListBox3.Items.Item(0)) Then
-                            stringarr = simbs & Form1.ListBox3.Items.Item(0)
+                            inizio_blocco = inizio_ora & Form1.ListBox3.Items.Item(0)
                         Else
 
                             For i = 0 To Form1.ListBox3.Items.Count - 1
                                 If Val(orario) > Val(Form1.ListBox3.Items.Item(i)) Then
-                                    stringarr = simbs & Form1.ListBox3.Items.Item(i)
+                                    inizio_blocco = inizio_ora & Form1.ListBox3.Items.Item(i)
                                 End If
                             Next
                         End If
@@ -287,10 +286,10 @@ Partial Module Module1
 
 procced:
 
-                If InStr(Form1.TextBox1.Text, stringarr) <> 0 Then
+                If InStr(Form1.TextBox1.Text, inizio_blocco) <> 0 Then
 
                     Application.DoEvents()
-                    a1 = InStr(Form1.TextBox1.Text, stringarr)
+                    a1 = InStr(Form1.TextBox1.Text, inizio_blocco)
                     a2 = InStr(a1, Form1.TextBox1.Text, fine_ora)
 
                     If a2 <> 0 Then

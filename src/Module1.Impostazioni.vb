@@ -78,7 +78,7 @@ Partial Module Module1
 
         ' A saved position below 1 counts as unset and centres the window. For example, a
         ' 1920-pixel-wide screen gives 960 - 256 = 704.
-        If Val(Val(Mid(r(4), 9))) < 1 Then
+        If Val(Mid(r(4), 9)) < 1 Then
             res = Screen.PrimaryScreen.Bounds
             posx = res.Width / 2 - 256
         Else
@@ -86,7 +86,7 @@ Partial Module Module1
         End If
 
         ' Same rule vertically. For example, a 1080-pixel-high screen gives 540 - 215 = 325.
-        If Val(Val(Mid(r(5), 9))) < 1 Then
+        If Val(Mid(r(5), 9)) < 1 Then
             res = Screen.PrimaryScreen.Bounds
             posy = res.Height / 2 - 215
         Else

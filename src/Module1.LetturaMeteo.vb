@@ -5,10 +5,6 @@ Partial Module Module1
     ''' image in place.
     ''' </summary>
     Public Sub lettura_meteo()
-        Dim i As Integer
-
-        Dim KL As String
-
         ' With icMet_sc = 1 everything else is skipped, including tip_meteo, and
         ' lettura_meteo_ico2 does the whole job.
         If icMet_sc = 1 Then
