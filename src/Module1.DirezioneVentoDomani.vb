@@ -8,7 +8,7 @@ Partial Module Module1
  Public Sub direzione_vento_giornata_domani()
         ' Any runtime error jumps to the fallback at the end. For example, a missing d_vent_ogg
         ' array or an image index beyond the list's count.
-        On Error GoTo 2
+        On Error GoTo errore
         ' While either timer runs, the icon is hidden and nothing else is updated, not even
         ' d_vent_ogg(2). This routine never sets Visible back to True.
         If Form1.Timer12.Enabled = True Or Form1.Timer16.Enabled = True Then
@@ -227,11 +227,11 @@ Partial Module Module1
         ' Without this exit, every successful call would fall through into the fallback and
         ' overwrite the chosen image.
         Exit Sub
-2:
+errore:
         ' Resume clears the pending error before the fallback runs. An error raised inside the
         ' fallback itself is then not caught by this handler.
-        Resume 3
-3:
+        Resume icona_predefinita
+icona_predefinita:
         ' The fallback always reads ImageList2, even when light_o is 1.
         Form1.PictureBox8.Image = Form1.ImageList2.Images(0)
     End Sub

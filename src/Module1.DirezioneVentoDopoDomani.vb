@@ -8,9 +8,9 @@ Partial Module Module1
     ''' </summary>
     Public Sub direzione_vento_giornata_dopo_domani()
 
-        ' Any runtime error jumps to l3 and ends with the default icon. A d_vent_ogg array that
+        ' Any runtime error jumps to errore and ends with the default icon. A d_vent_ogg array that
         ' was never dimensioned, or an image index past the end of the list, takes this path.
-        On Error GoTo l3
+        On Error GoTo errore
         ' While either timer runs, the icon is hidden and neither the label nor the image is
         ' updated. This routine never sets Visible back to True.
         If Form1.Timer12.Enabled = True Or Form1.Timer16.Enabled = True Then
@@ -233,10 +233,10 @@ Partial Module Module1
         ' This exit keeps a successful run from falling into the error handler, which would
         ' replace the chosen icon with the default one.
         Exit Sub
-l3:
+errore:
         ' Resume clears the pending error before the fallback runs.
-        Resume l4
-l4:
+        Resume icona_predefinita
+icona_predefinita:
         ' Index 0 sits outside every 16-image block, so it serves as the default. It always comes
         ' from ImageList2, whatever the light_o setting.
         Form1.PictureBox9.Image = Form1.ImageList2.Images(0)

@@ -19,9 +19,9 @@ Partial Module Module1
 
     Public Sub direzione_vento_giornata_oggi()
         ' Any runtime error, such as d_vent_ogg not yet sized or an index past the end of an image
-        ' list, jumps to L4, which resumes at L3 and leaves silently; the icon then keeps whatever
-        ' image it had before.
-        On Error GoTo L4 '1
+        ' list, jumps to errore, which resumes at fine and leaves silently; the icon then keeps
+        ' whatever image it had before.
+        On Error GoTo errore '1
 
         ' While either timer runs the icon is hidden and the routine returns before anything is
         ' updated. Visible is never set back to True here, so showing the icon again is left to
@@ -250,12 +250,12 @@ Partial Module Module1
 
         End Select
 
-L3:
+fine:
 
         Exit Sub
-L4:
+errore:
         'quit sub'1 v 1.1.4
-        Resume L3 '1
+        Resume fine '1
     End Sub
 
 

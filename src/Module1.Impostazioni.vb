@@ -41,14 +41,14 @@ Partial Module Module1
     ''' <summary>
     ''' Loads every setting from VWS\Set.txt and applies it to Form1 and Form5. Settings are found
     ''' by line position alone, counting from 0, so inserting or removing a line in the file shifts
-    ''' every later setting. Any runtime error jumps to x, which applies defaults and rewrites the
-    ''' file.
+    ''' every later setting. Any runtime error jumps to errore_carica, which applies defaults and
+    ''' rewrites the file.
     ''' </summary>
     Sub carica_set()
-        On Error GoTo x
+        On Error GoTo errore_carica
         Dim path As String = aPath & slach & "VWS\Set.txt"
-        ' A missing file raises the error here and takes the default path at x, before the Exists
-        ' check below runs.
+        ' A missing file raises the error here and takes the default path at errore_carica, before
+        ' the Exists check below runs.
         Dim myFile As System.IO.StreamReader = System.IO.File.OpenText(path)
         Dim riga As String
         Dim r(60) As String
@@ -389,12 +389,12 @@ Partial Module Module1
         dayweek()
         ' Exiting here keeps the successful load from running into the default block below.
         Exit Sub
-x:      tttip = 1
+errore_carica: tttip = 1
         ssound = 1 'Sonoro attivo/disattivo
         ' Resume ends the error-handling state before the defaults run. GoTo would leave the
-        ' handler active, so another error there would not return to x.
-        Resume x1
-x1:
+        ' handler active, so another error there would not return to errore_carica.
+        Resume predefiniti
+predefiniti:
         tttip = 1
         ssound = 1 'Sonoro attivo/disattivo
         sel_ski = 1
