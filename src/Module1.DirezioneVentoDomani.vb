@@ -1,11 +1,12 @@
 Partial Module Module1
     Public direzione_domani As String
- ''' <summary>
- ''' Picks tomorrow's wind-direction icon for PictureBox8 from direzione_domani, light_o,
- ''' wind_from1 and icona_dir, and copies direzione_domani into d_vent_ogg(2). If direzione_domani,
- ''' light_o or wind_from1 matches no case, the picture keeps its previous image.
- ''' </summary>
- Public Sub direzione_vento_giornata_domani()
+    ''' <summary>
+    ''' Picks tomorrow's wind-direction icon for PictureBox8 from direzione_domani, light_o,
+    ''' wind_from1 and icona_dir, and copies direzione_domani into d_vent_ogg(2). If
+    ''' direzione_domani, light_o or wind_from1 matches no case, the picture keeps its previous
+    ''' image.
+    ''' </summary>
+    Public Sub direzione_vento_giornata_domani()
         ' Any runtime error jumps to the fallback at the end. For example, a missing d_vent_ogg
         ' array or an image index beyond the list's count.
         On Error GoTo errore
@@ -78,21 +79,21 @@ Partial Module Module1
                     Case 0
                         Select Case direzione_domani
                             Case "N"
-      Form1.PictureBox8.Image = Form1.ImageList2.Images(9 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(9 + icona_con)
                             Case "NNE"
-  Form1.PictureBox8.Image = Form1.ImageList2.Images(10 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(10 + icona_con)
                             Case "NE"
-  Form1.PictureBox8.Image = Form1.ImageList2.Images(11 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(11 + icona_con)
                             Case "ENE"
-  Form1.PictureBox8.Image = Form1.ImageList2.Images(12 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(12 + icona_con)
                             Case "E"
-   Form1.PictureBox8.Image = Form1.ImageList2.Images(13 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(13 + icona_con)
                             Case "ESE"
-   Form1.PictureBox8.Image = Form1.ImageList2.Images(14 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(14 + icona_con)
                             Case "SE"
-  Form1.PictureBox8.Image = Form1.ImageList2.Images(15 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(15 + icona_con)
                             Case "SSE"
-  Form1.PictureBox8.Image = Form1.ImageList2.Images(16 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(16 + icona_con)
                             Case "S"
                                 Form1.PictureBox8.Image = Form1.ImageList2.Images(1 + icona_con)
                             Case "SSW"
@@ -131,21 +132,21 @@ Partial Module Module1
                             Case "SSE"
                                 Form1.PictureBox8.Image = Form1.ImageList2.Images(8 + icona_con)
                             Case "S"
- Form1.PictureBox8.Image = Form1.ImageList2.Images(9 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(9 + icona_con)
                             Case "SSW"
- Form1.PictureBox8.Image = Form1.ImageList2.Images(10 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(10 + icona_con)
                             Case "SW"
- Form1.PictureBox8.Image = Form1.ImageList2.Images(11 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(11 + icona_con)
                             Case "WSW"
-   Form1.PictureBox8.Image = Form1.ImageList2.Images(12 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(12 + icona_con)
                             Case "W"
-   Form1.PictureBox8.Image = Form1.ImageList2.Images(13 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(13 + icona_con)
                             Case "WNW"
-  Form1.PictureBox8.Image = Form1.ImageList2.Images(14 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(14 + icona_con)
                             Case "NW"
-  Form1.PictureBox8.Image = Form1.ImageList2.Images(15 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(15 + icona_con)
                             Case "NNW"
-  Form1.PictureBox8.Image = Form1.ImageList2.Images(16 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList2.Images(16 + icona_con)
                         End Select
                 End Select
             ' This block is the same mapping as the light_o 0 block, read from ImageList26. Both
@@ -155,21 +156,21 @@ Partial Module Module1
                     Case 0
                         Select Case direzione_domani
                             Case "N"
-           Form1.PictureBox8.Image = Form1.ImageList26.Images(9 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(9 + icona_con)
                             Case "NNE"
-           Form1.PictureBox8.Image = Form1.ImageList26.Images(10 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(10 + icona_con)
                             Case "NE"
-           Form1.PictureBox8.Image = Form1.ImageList26.Images(11 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(11 + icona_con)
                             Case "ENE"
-           Form1.PictureBox8.Image = Form1.ImageList26.Images(12 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(12 + icona_con)
                             Case "E"
-           Form1.PictureBox8.Image = Form1.ImageList26.Images(13 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(13 + icona_con)
                             Case "ESE"
-           Form1.PictureBox8.Image = Form1.ImageList26.Images(14 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(14 + icona_con)
                             Case "SE"
-           Form1.PictureBox8.Image = Form1.ImageList26.Images(15 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(15 + icona_con)
                             Case "SSE"
-           Form1.PictureBox8.Image = Form1.ImageList26.Images(16 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(16 + icona_con)
                             Case "S"
                                 Form1.PictureBox8.Image = Form1.ImageList26.Images(1 + icona_con)
                             Case "SSW"
@@ -206,21 +207,21 @@ Partial Module Module1
                             Case "SSE"
                                 Form1.PictureBox8.Image = Form1.ImageList26.Images(8 + icona_con)
                             Case "S"
-      Form1.PictureBox8.Image = Form1.ImageList26.Images(9 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(9 + icona_con)
                             Case "SSW"
-      Form1.PictureBox8.Image = Form1.ImageList26.Images(10 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(10 + icona_con)
                             Case "SW"
-      Form1.PictureBox8.Image = Form1.ImageList26.Images(11 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(11 + icona_con)
                             Case "WSW"
-       Form1.PictureBox8.Image = Form1.ImageList26.Images(12 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(12 + icona_con)
                             Case "W"
-       Form1.PictureBox8.Image = Form1.ImageList26.Images(13 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(13 + icona_con)
                             Case "WNW"
-  Form1.PictureBox8.Image = Form1.ImageList26.Images(14 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(14 + icona_con)
                             Case "NW"
-  Form1.PictureBox8.Image = Form1.ImageList26.Images(15 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(15 + icona_con)
                             Case "NNW"
-  Form1.PictureBox8.Image = Form1.ImageList26.Images(16 + icona_con)
+                                Form1.PictureBox8.Image = Form1.ImageList26.Images(16 + icona_con)
                         End Select
                 End Select
         End Select
